@@ -1,0 +1,2 @@
+<%@ Page MasterPageFile="~/SiteMaster.Master" %>
+<asp:Content ContentPlaceHolderID="MainContent" runat="server"><h1>Apps</h1></asp:Content>
